@@ -75,11 +75,15 @@ Public Class Form1Tests
         form.Button3.PerformClick()
     End Sub
 
-    ''' <summary>Runs a click and returns the lines it appended to getest.txt.</summary>
-    Private Function LoggedBy(click As Button) As String()
+    ''' <summary>
+    ''' Runs a click that ends the game (the loop flag cleared) and returns the one line it
+    ''' appended to getest.txt.
+    ''' </summary>
+    Private Function GameEndLine(click As Button) As String
         Dim before = If(IO.File.Exists(logPath), IO.File.ReadAllLines(logPath).Length, 0)
         click.PerformClick()
-        Return IO.File.ReadAllLines(logPath).Skip(before).ToArray()
+        Assert.False(Field("gameon"))
+        Return Assert.Single(IO.File.ReadAllLines(logPath).Skip(before))
     End Function
 
     Private Shared Function AllCodes() As IEnumerable(Of Integer)
@@ -183,9 +187,7 @@ Public Class Form1Tests
             form.Button7.PerformClick()
         Next
         Assert.Equal({4, True}, {Field("cycle"), Field("gameon")})
-        Dim logged = LoggedBy(form.Button7)
-        Assert.False(Field("gameon"))
-        Assert.Contains("Cards Put Up = 0  ", Assert.Single(logged))
+        Assert.Contains("Cards Put Up = 0  ", GameEndLine(form.Button7))
     End Sub
 
     <Fact>
@@ -203,19 +205,16 @@ Public Class Form1Tests
         Board()(8, 2) = 213
         Board()(8, 3) = 313
         Board()(8, 4) = 413
-        Dim logged = LoggedBy(form.Button8)
-        Assert.False(Field("gameon"))
-        Assert.Contains("Cards Put Up = 52  ", Assert.Single(logged))
+        Assert.Contains("Cards Put Up = 52  ", GameEndLine(form.Button8))
     End Sub
 
     <Fact>
     Public Sub PlayAGameLogsTheCardsPutUpAndTheAccount()
         Open()
-        Dim logged = LoggedBy(form.Button10)
+        Dim line = GameEndLine(form.Button10)
         Dim n = CardsPutUp()
-        Assert.False(Field("gameon"))
-        Assert.StartsWith("1  ", Assert.Single(logged))
-        Assert.EndsWith("  Cards Put Up = " & n & "  Account = $ " & (5 * n - 52) & ".00  Deal was " & form.TextBox22.Text, logged(0))
+        Assert.StartsWith("1  ", line)
+        Assert.EndsWith("  Cards Put Up = " & n & "  Account = $ " & (5 * n - 52) & ".00  Deal was " & form.TextBox22.Text, line)
     End Sub
 
     <Fact>
@@ -269,10 +268,10 @@ Public Class Form1Tests
     <Fact>
     Public Sub TheAccountRunsAcrossGamesOnOneForm()
         Open()
-        Dim first = LoggedBy(form.Button10)
-        Dim second = LoggedBy(form.Button10)
+        Dim first = GameEndLine(form.Button10)
+        Dim second = GameEndLine(form.Button10)
         Dim account = Function(line As String) CInt(Regex.Match(line, "Account = \$ (-?\d+)\.00").Groups(1).Value)
-        Assert.StartsWith("2  ", Assert.Single(second))
-        Assert.Equal(account(Assert.Single(first)) + 5 * CardsPutUp() - 52, account(second(0)))
+        Assert.StartsWith("2  ", second)
+        Assert.Equal(account(first) + 5 * CardsPutUp() - 52, account(second))
     End Sub
 End Class
