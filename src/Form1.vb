@@ -205,7 +205,8 @@ Public Class Form1
                     getPic(8, r, ace)
                     getPic(col, board(col, 19), 0)
                     board(col, 19) = board(col, 19) - 1
-                    board(col, 0) = board(col, 0) - 1
+                    ' Row 0 moves only when the Ace was the whole face-up run.
+                    If board(col, 0) > board(col, 19) Then board(col, 0) = board(col, 19)
                     ' When row 0 reaches 0 the pile is empty and no card is turned up.
                     If board(col, 0) > 0 Then
                         '*** Next card up

@@ -132,6 +132,13 @@ Public Class Form1Tests
         Assert.Equal({0, 0}, {Board()(1, 0), Board()(1, 19)})
         Assert.Equal({2, 2, 305}, {Board()(3, 0), Board()(3, 19), Board()(3, 2)})
         Assert.Equal({2, 3, 23}, {Field("deck3ptr"), Field("place"), Field("decksize")})
+
+        ' An Ace played from the deck onto a two ends a run of two; putting it up leaves the two
+        ' as the run's first card.
+        DealKnown({({110}), ({112}), ({209, 302}), ({312}), ({108}), ({208}), ({407})}, {0, 0, 101})
+        form.Button6.PerformClick()
+        form.Button4.PerformClick()
+        Assert.Equal({101, 3, 3, 302}, {Board()(8, 1), Board()(3, 0), Board()(3, 19), Board()(3, 3)})
     End Sub
 
     <Fact>
