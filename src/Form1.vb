@@ -264,9 +264,10 @@ Public Class Form1
             End If
             For col2 = 1 To 7
                 ' For an empty col2, row 19 is 0, so the lookup reads its row 0 value, which is 0
-                ' and matches no target. Empty piles are filled only by anyKings.
+                ' and matches no target. Empty piles are filled only by anyKings. An empty col1 gives
+                ' onthetop 0, which moves nothing.
                 cardup = board(col2, 19)
-                If board(col2, cardup) = Dpoint Or board(col2, cardup) = Dpoint2 Then
+                If onthetop > 0 And (board(col2, cardup) = Dpoint Or board(col2, cardup) = Dpoint2) Then
                     colup = col2
                     stopper = InputBox("Ready to move from Col. " + Convert.ToString(col1) + " to Col. " + Convert.ToString(colup))
                     Movestack(col1, colup)
@@ -289,7 +290,8 @@ Public Class Form1
         Dim Dpoint As Integer
         Dim Dpoint2 As Integer
         madeaMove = False
-        ' Only the last turned card, at deck3ptr, can be played.
+        ' Only the last turned card, at deck3ptr, can be played. With none showing, deck3ptr is 0
+        ' and c is 0, which plays nothing.
         c = board(0, deck3ptr)
         If c > 400 Then
             Dpoint = c - 299
@@ -307,7 +309,7 @@ Public Class Form1
         For col = 1 To 7
             newplace = board(col, 19)
             '*** First column that has a match -put it on the Board        
-            If board(col, newplace) = Dpoint Or board(col, newplace) = Dpoint2 Then
+            If c > 0 And (board(col, newplace) = Dpoint Or board(col, newplace) = Dpoint2) Then
                 stopper = InputBox("Ready to move from Deck to Col. " + Convert.ToString(col))
                 ' The card goes one row below the pile's last card. Row 0 is left as is because
                 ' the card joins the face-up run.

@@ -166,6 +166,12 @@ Public Class Form1Tests
         form.Button5.PerformClick()
         Assert.Equal({6, 8, 106, 405}, {Board()(6, 0), Board()(6, 19), Board()(6, 7), Board()(6, 8)})
         Assert.Equal({4, 4, 108, 0}, {Board()(5, 0), Board()(5, 19), Board()(5, 4), Board()(5, 5)})
+
+        ' A pile emptied by a move is no card to move onto an Ace.
+        DealKnown({({110}), ({311}), ({201}), ({312}), ({108}), ({208}), ({405})}, {})
+        form.Button5.PerformClick()
+        form.Button5.PerformClick()
+        Assert.Equal({0, 0, 3, 3}, {Board()(1, 0), Board()(1, 19), Board()(3, 19), Board()(2, 19)})
     End Sub
 
     <Fact>
@@ -175,6 +181,13 @@ Public Class Form1Tests
         form.Button6.PerformClick()
         Assert.Equal({3, 4, 305}, {Board()(3, 0), Board()(3, 19), Board()(3, 4)})
         Assert.Equal({"3", "23"}, {form.TextBox17.Text, form.TextBox18.Text})
+
+        ' Once all three turned cards are played, none shows and nothing goes onto an Ace.
+        DealKnown({({110}), ({112}), ({201}), ({312}), ({108}), ({208}), ({405})}, {209, 310, 211})
+        For i = 1 To 4
+            form.Button6.PerformClick()
+        Next
+        Assert.Equal({7, 3, 0, 21}, {Board()(4, 19), Board()(3, 19), Field("deck3ptr"), Field("decksize")})
     End Sub
 
     <Fact>
