@@ -315,8 +315,7 @@ Public Class Form1
                 ' the card joins the face-up run.
                 board(col, board(col, 19) + 1) = board(0, deck3ptr)
                 board(col, 19) += 1
-                Dim temp As Integer = board(col, 19)
-                getPic(col, temp, board(col, temp))
+                getPic(col, board(col, 19), board(col, board(col, 19)))
                 madeaMove = True
                 UpdateDeck()
                 Show19s()
