@@ -587,8 +587,8 @@ Public Class Form1
 
         ' The file is getest.txt in the user's Documents folder, opened to append one line per
         ' game.
-        Using output As IO.StreamWriter = New IO.StreamWriter(path + Convert.ToString("\getest.txt"), True)
-            output.WriteLine(Convert.ToString(gamenum) & "  " & Date.Now & "  " & "Cards Put Up = " & total & "  " & "Account = $ " & moneyTotal & ".00  Deal was " & TextBox22.Text)
+        Using output As IO.StreamWriter = New IO.StreamWriter(path + "\getest.txt", True)
+            output.WriteLine(gamenum & "  " & Date.Now & "  " & "Cards Put Up = " & total & "  " & "Account = $ " & moneyTotal & ".00  Deal was " & TextBox22.Text)
 
         End Using
     End Sub
