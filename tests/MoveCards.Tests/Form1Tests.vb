@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Text.RegularExpressions
-
 ''' <summary>
 ''' Each test drives a Form1 through its buttons. A timer on the test's own thread answers every
 ''' InputBox a move opens with OK. Form1's arrays are Shared, so these tests run one at a time.
